@@ -1,0 +1,7 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Forms Designer generated code "
+#End Region
+
+End Class

@@ -1,0 +1,792 @@
+Imports System.IO
+Imports Microsoft.Win32
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region " 'status panel name constants "
+    ' these really are constants (not read from resources)
+    Private Const statusModName As String = "Current mod "
+#End Region
+
+
+#Region " Startup - Form1_Load event, executable selection "
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        lbxMods.Enabled = False
+        btnStart.Enabled = False
+
+        Try
+
+            ' GetSetting returns an empty string when nothing was saved. That empty result and any
+            ' failure both fall through to asking for the exe.
+            Dim exePath As String = GetSetting("BelveDorBF2Launcher", "Settings", "exePath")
+
+            If exePath.Length > 0 Then
+                Dim exeFI As New FileInfo(exePath)
+
+                If exeFI.Exists Then
+                    LoadFromExePath(exePath)
+                    Exit Sub
+                End If
+            End If
+
+        Catch
+
+        End Try
+
+        ' Fallback order: the Battlefield 2 install folder from the registry, then a file dialog
+        ' started there.
+        Dim bf2Dir As String = GetBF2InstallDir()
+        Dim exeToLoad As String = SelectExe(bf2Dir)
+        LoadFromExePath(exeToLoad)
+    End Sub
+
+
+    Public Function GetBF2InstallDir() As String
+        Dim rKey As RegistryKey
+
+        Try
+            ' If the key is missing, OpenSubKey returns Nothing and GetValue throws. The Catch
+            ' then returns "C:\".
+            rKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Electronic Arts\EA Games\Battlefield 2", False)
+            Dim InstallDir As String = CStr(rKey.GetValue("InstallDir", "C:\"))
+            rKey.Close()
+            rKey.Flush()
+            Return InstallDir
+        Catch ex As Exception
+            Return "C:\"
+        End Try
+    End Function
+
+
+    ''' <summary>
+    ''' Cancelling the dialog passes "" here, and New FileInfo("") throws. The user gets "error
+    ''' finding exe" and mods and Start stay disabled.
+    ''' </summary>
+    Public Sub LoadFromExePath(ByVal exePath As String)
+        ' Both are disabled first so that every early exit below leaves Start unavailable until a
+        ' valid exe with at least one mod is loaded.
+        lbxMods.Enabled = False
+        btnStart.Enabled = False
+
+        Dim exeFI As FileInfo
+        Try
+            exeFI = New FileInfo(exePath)
+
+            If Not exeFI.Exists Then
+                tbxBF2ExecutablePath.Text = "No Exe Path Specified"
+                MsgBox("Executable doesn't exist", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+        Catch e As Exception
+            MsgBox("error finding exe")
+            Exit Sub
+        End Try
+
+        tbxBF2ExecutablePath.Text = exeFI.FullName
+        Try
+            ' Saved so that the next Form1_Load can reopen this exe without a dialog.
+            SaveSetting("BelveDorBF2Launcher", "Settings", "exePath", exeFI.FullName)
+        Catch
+        End Try
+
+        ' Mods are looked for in the mods folder next to the chosen exe.
+        bf2Path = exeFI.DirectoryName
+
+        GetMods()
+
+        If lbxMods.Items.Count <= 0 Then
+            Exit Sub
+        End If
+        lbxMods.SelectedIndex = 0
+
+        lbxMods.Enabled = True
+        btnStart.Enabled = True
+
+        ' Fills modes, available maps and the status bar for the first mod.
+        lbxMods_SelectedIndexChanged(Nothing, Nothing)
+
+        Text = "BFStarter - " & TabControl.SelectedTab.Text
+
+        ' Later entries start with CR LF, so each event lands on its own line after this first
+        ' one.
+        tbxEvents.AppendText(DateTime.Now.ToLongTimeString & " BFStarter initialised")
+    End Sub
+
+
+    Public Function SelectExe(ByVal startPath As String) As String
+        Dim exeDlg As New OpenFileDialog()
+        Try
+            exeDlg.InitialDirectory = startPath
+        Catch
+
+        End Try
+        exeDlg.Filter = "BF2  (*.exe)|*.exe|All files (*.*)|*.*"
+
+        If exeDlg.ShowDialog() <> DialogResult.OK Then
+            Return ""
+        End If
+
+        Return exeDlg.FileName
+    End Function
+
+
+#End Region
+
+#Region " Button, menu item, list and map size events "
+
+    Private Sub btnChooseExe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChooseExe.Click
+        Dim exe As String
+        exe = SelectExe(GetBF2InstallDir())
+        LoadFromExePath(exe)
+    End Sub
+
+
+    ''' <summary>
+    ''' Each subfolder of mods becomes one bf2Mod in the list and one entry in the mod menu.
+    ''' </summary>
+    Public Sub GetMods()
+        modsDirPath = bf2Path & "\mods"
+        Dim modsDir As New DirectoryInfo(modsDirPath)
+        Dim modList() As DirectoryInfo
+
+        modList = modsDir.GetDirectories()
+
+        lbxMods.Items.Clear()
+
+        For Each modsDir In modList
+            Dim newMod As New bf2Mod(modsDir)
+            lbxMods.Items.Add(newMod)
+        Next
+
+        Try
+            For Each modObj As bf2Mod In lbxMods.Items
+                Dim modMenuItem As New MenuItem(modObj.ToString)
+                MenuItem5.MenuItems.Add(modMenuItem)
+                AddHandler modMenuItem.Click, AddressOf MenuModList_Click
+            Next
+
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
+    End Sub
+
+    Private Sub lbxMods_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbxMods.SelectedIndexChanged
+        If lbxMods.SelectedItem Is Nothing Then
+            Exit Sub
+        End If
+
+        Dim selectedMod As bf2Mod = CType(lbxMods.SelectedItem, bf2Mod)
+
+        cmbxGamePlayModes.Items.Clear()
+        lbxAvailMaps.Items.Clear()
+        lvwSelectedMaps.Items.Clear()
+
+        ' Rescans the mod's maps into the available list.
+        btnRefresh_Click(Nothing, Nothing)
+
+        statusPanel2.Text = statusModName & selectedMod.ToString
+
+        ' check the menu item of the selected mod
+        For Each modMenuItem As MenuItem In MenuItem5.MenuItems
+            modMenuItem.Checked = False
+            If modMenuItem.Text = selectedMod.ToString Then
+                modMenuItem.Checked = True
+            End If
+        Next
+    End Sub
+
+
+    Private Sub btnAddMap_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        addMaps()
+    End Sub
+
+
+    Private Sub lvwSelectedMaps_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        cmbxGamePlayModes.Enabled = True
+
+        If lvwSelectedMaps.SelectedItems Is Nothing OrElse lvwSelectedMaps.SelectedItems.Count = 0 Then
+            Exit Sub
+        End If
+
+        Dim selectedMapItem As ListViewItem = lvwSelectedMaps.SelectedItems(0)
+        Dim selectedMap As Map = CType(selectedMapItem.Tag, Map)
+
+        ' show the modes of this map
+        cmbxGamePlayModes.BeginUpdate()
+        cmbxGamePlayModes.Items.Clear()
+        For Each gpm As String In selectedMap.gpms
+            cmbxGamePlayModes.Items.Add(gpm)
+        Next
+
+        If sender Is MenuItem5 Then
+            ' if came through menu, textBox doesn't have text, so set it
+            cmbxGamePlayModes.Text = selectedMapItem.SubItems(2).Text
+        End If
+
+        cmbxGamePlayModes.EndUpdate()
+
+
+        Dim gpmT As String = selectedMapItem.SubItems(2).Text
+        ' FindString matches by prefix, ignoring case, and returns -1 when nothing matches, which
+        ' clears the selection.
+        Dim gpmIndex As Integer = cmbxGamePlayModes.FindString(gpmT)
+        cmbxGamePlayModes.SelectedIndex = gpmIndex
+
+        ' setup radio buttons
+        Dim sizeT As String = selectedMapItem.SubItems(1).Text
+        ' The size column always holds text written from GetSize or a radio button Tag.
+        Dim sizeI As Integer = CType(sizeT, Integer)
+        SetMapSizeRadioButton(sizeI)
+
+        ' get allowed sizes for this gpm and apply override if enabled
+        Dim allowSizes As Integer = selectedMap.GetSizesForGPM(gpmT)
+
+        If Not cbxOverride.Checked Then
+            SetAvailableMapSizes(allowSizes)
+        Else
+            ' With override on, all four sizes are enabled whatever the mode allows.
+            SetAvailableMapSizes(240)
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Returns Nothing when no size button is checked. The caller's Try then swallows the failed
+    ''' Tag read.
+    ''' </summary>
+    Public Function GetSelectedMapSizeRadioButtion() As RadioButton
+        If rbtnMapSize16.Checked Then Return rbtnMapSize16
+        If rbtnMapSize32.Checked Then Return rbtnMapSize32
+        If rbtnMapSize64.Checked Then Return rbtnMapSize64
+        If rbtnMapSize128.Checked Then Return rbtnMapSize128
+
+    End Function
+
+    Public Sub SetMapSizeRadioButton(ByVal size As Integer)
+        Select Case size
+            Case 16
+                rbtnMapSize16.Checked = True
+            Case 32
+                rbtnMapSize32.Checked = True
+            Case 64
+                rbtnMapSize64.Checked = True
+            Case 128
+                rbtnMapSize128.Checked = True
+        End Select
+    End Sub
+
+
+    ''' <summary>
+    ''' After the message box for an unknown size, the function returns Nothing.
+    ''' </summary>
+    Public Function GetMapSizeRadioButton(ByVal size As Integer) As RadioButton
+        Select Case size
+            Case 16
+                Return rbtnMapSize16
+            Case 32
+                Return rbtnMapSize32
+            Case 64
+                Return rbtnMapSize64
+            Case 128
+                Return rbtnMapSize128
+            Case Else
+                MsgBox("GetMapSizeRadioButton size = " & size.ToString & " ?")
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' Sizes are tried from smallest to largest. The function returns 0 when no button is enabled.
+    ''' </summary>
+    Public Function SetFirstAvailSizeButton() As Integer
+        'turn on first available
+        If rbtnMapSize16.Enabled Then
+            rbtnMapSize16.Checked = True
+            Return 16
+        End If
+
+        If rbtnMapSize32.Enabled Then
+            rbtnMapSize32.Checked = True
+            Return 32
+        End If
+
+        If rbtnMapSize64.Enabled Then
+            rbtnMapSize64.Checked = True
+            Return 64
+        End If
+
+        If rbtnMapSize128.Enabled Then
+            rbtnMapSize128.Checked = True
+            Return 128
+        End If
+
+    End Function
+
+    ''' <summary>
+    ''' Sizes are a bit mask where each size is its own bit. For example, 48 (16+32) enables only
+    ''' the 16 and 32 buttons, and 240 (16+32+64+128) enables all four.
+    ''' </summary>
+    Public Sub SetAvailableMapSizes(ByVal sint As Integer)
+        rbtnMapSize16.Enabled = (sint And 16) <> 0
+        rbtnMapSize32.Enabled = (sint And 32) <> 0
+        rbtnMapSize64.Enabled = (sint And 64) <> 0
+        rbtnMapSize128.Enabled = (sint And 128) <> 0
+    End Sub
+
+    Private Sub rbtnMapSize_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Not sender.checked = False Then ' we only want the new value (not each radio button's old state)
+            ' mapavail picks the target of the edit. False changes the highlighted row in the
+            ' rotation list, True changes the Map object selected in the available list.
+            If Not mapavail Then
+                ' change map size in the selected map list
+
+                ' get checked radio button
+                If lvwSelectedMaps.SelectedItems Is Nothing OrElse lvwSelectedMaps.SelectedItems.Count = 0 Then
+                    Exit Sub
+                End If
+
+                Try
+                    Dim mapSize As Integer = CType(GetSelectedMapSizeRadioButtion.Tag, Integer)
+
+                    Dim selectedMapItem As ListViewItem = lvwSelectedMaps.SelectedItems(0)
+                    selectedMapItem.SubItems(1).Text = mapSize.ToString
+                Catch ex As Exception
+                End Try
+
+
+            Else
+                If lbxAvailMaps.SelectedItems Is Nothing OrElse lbxAvailMaps.SelectedItems.Count = 0 Then
+                    Exit Sub
+                End If
+
+                Dim mapSize As Integer = CType(sender.Tag, Integer)
+
+
+                Dim selectedMap As Map = CType(lbxAvailMaps.SelectedItems(0), Map)
+                selectedMap.SetSize(mapSize)
+            End If
+        End If
+    End Sub
+
+
+    Private Sub cmbxGamePlayModes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        If Not mapavail Then
+
+            If lvwSelectedMaps.SelectedItems Is Nothing OrElse lvwSelectedMaps.SelectedItems.Count = 0 Then
+                Exit Sub
+            End If
+
+            Try
+                Dim gpm As String = CStr(cmbxGamePlayModes.SelectedItem)
+                Dim selectedMapItem As ListViewItem = lvwSelectedMaps.SelectedItems(0)
+                selectedMapItem.SubItems(2).Text = gpm
+
+                Dim allowSizes As Integer = selectedMapItem.Tag.GetSizesForGPM(gpm)
+                SetAvailableMapSizes(allowSizes)
+
+            Catch ex As Exception
+                MsgBox(ex.ToString)
+            End Try
+        Else
+            If lbxAvailMaps.SelectedItems Is Nothing OrElse lbxAvailMaps.SelectedItems.Count = 0 Then
+                Exit Sub
+            End If
+
+            ' get current gpm for this map
+            ' get list of all allowd sizes
+
+
+            Dim selectedMap As Map = CType(lbxAvailMaps.SelectedItems(0), Map)
+            Dim CurrGpm As String = selectedMap.GetGPM
+            Dim sizes As Integer
+            Dim selgpm As String = CType(cmbxGamePlayModes.SelectedItem, String)
+
+            ' If the mode did not actually change, this exits so that the size the user picked is
+            ' not reset.
+            sizes = selectedMap.GetSizesForGPM(selgpm)
+            If selgpm = CurrGpm Then
+                Exit Sub
+            End If
+
+            'set Availabe sizes
+            SetAvailableMapSizes(sizes)
+
+
+            'select new size button
+            Dim Size As Integer
+            ' SetFirstAvailSizeButton returns 0 when no size is enabled, and that 0 is passed to
+            ' SetSize.
+            Size = SetFirstAvailSizeButton()
+            selectedMap.SetSize(Size)
+
+            selectedMap.SetGPM(selgpm)
+        End If
+    End Sub
+
+
+    Private Sub cmbxGamePlayModes_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Typed text only counts as a mode when override is on. A typed mode has no known sizes,
+        ' so all four are enabled.
+        If Not cbxOverride.Checked Then
+            Exit Sub
+        End If
+
+        If Not mapavail Then
+
+            If lvwSelectedMaps.SelectedItems Is Nothing OrElse lvwSelectedMaps.SelectedItems.Count = 0 Then
+                Exit Sub
+            End If
+
+            Try
+                Dim selectedMapItem As ListViewItem = lvwSelectedMaps.SelectedItems(0)
+                selectedMapItem.SubItems(2).Text = cmbxGamePlayModes.Text
+
+                SetAvailableMapSizes(240)
+
+            Catch ex As Exception
+                MsgBox(ex.ToString)
+            End Try
+        Else
+            If lbxAvailMaps.SelectedItems Is Nothing OrElse lbxAvailMaps.SelectedItems.Count = 0 Then
+                Exit Sub
+            End If
+
+            ' get current gpm for this map
+            ' get list of all allowd sizes
+
+
+            Dim selectedMap As Map = CType(lbxAvailMaps.SelectedItems(0), Map)
+            Dim CurrGpm As String = selectedMap.GetGPM
+            Dim sizes As Integer
+            Dim selgpm As String = CType(cmbxGamePlayModes.SelectedItem, String)
+
+            sizes = selectedMap.GetSizesForGPM(selgpm)
+            If selgpm = CurrGpm Then
+                Exit Sub
+            End If
+
+            'set Availabe sizes
+            SetAvailableMapSizes(240)
+
+            'select new size button
+            Dim Size As Integer
+            Size = SetFirstAvailSizeButton()
+
+            selectedMap.SetGPM(cmbxGamePlayModes.Text)
+        End If
+    End Sub
+
+
+    Private Sub lbxAvailMaps_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        addMaps()
+    End Sub
+
+    Private Sub addMaps()
+        If lbxAvailMaps.SelectedItems Is Nothing Or lbxAvailMaps.SelectedItems.Count = 0 Then
+            Exit Sub
+        End If
+
+        For Each selectedMap As Map In lbxAvailMaps.SelectedItems
+            ' Maps named "Error" are never added to the rotation.
+            If selectedMap.name = "Error" Then
+                Continue For
+            End If
+            Dim mapItem As New ListViewItem
+            mapItem.Tag = selectedMap
+            mapItem.Checked = True
+            mapItem.Text = selectedMap.name
+            ' Column layout relied on elsewhere: SubItems(1) is the size and SubItems(2) is the
+            ' game mode.
+            mapItem.SubItems.Add(selectedMap.GetSize())
+            mapItem.SubItems.Add(selectedMap.GetGPM())
+
+            ' Each map is inserted at the top, so a multi-selection lands in reverse order.
+            ' Selecting A then B gives B above A.
+            lvwSelectedMaps.Items.Insert(0, mapItem)
+            lbxAvailMaps.SelectedItem = mapItem
+        Next
+    End Sub
+
+#End Region
+
+#Region " Timer elapsed event "
+
+    Private Sub timer_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs)
+        statusPanel3.Text = DateTime.Now.ToLongTimeString
+
+        If serverUp Then
+            ' Interval is in milliseconds, so the uptime is shown in milliseconds. With a 1000 ms
+            ' interval, one minute shows 60000.
+            serverUpTime = serverUpTime + timer.Interval
+            statusPanel4.Text = serverUpTime
+        End If
+    End Sub
+
+#End Region
+
+#Region " Available maps "
+
+    Private Sub lbxAvailMaps_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        cmbxGamePlayModes.Enabled = True
+
+        If lbxAvailMaps.SelectedItems Is Nothing OrElse lbxAvailMaps.SelectedItems.Count = 0 Then
+            Exit Sub
+        End If
+
+        ' With several maps selected, the last selected one drives the mode and size controls.
+        Dim selectedMap As Map = CType(lbxAvailMaps.SelectedItems(lbxAvailMaps.SelectedItems.Count - 1), Map)
+        Dim gpm As String
+        Dim setToCQ As Boolean = False
+
+        ' show the modes of this map
+        cmbxGamePlayModes.Items.Clear()
+        For Each gpm In selectedMap.gpms
+            cmbxGamePlayModes.Items.Add(gpm)
+
+            ' The comparison ignores case, and when conquest is offered it becomes the map's mode.
+            If gpm.ToLower = "gpm_cq" Then
+                setToCQ = True
+            End If
+        Next
+
+        If setToCQ Then
+            selectedMap.SetGPM("gpm_cq")
+        End If
+
+        cmbxGamePlayModes.Text = CType(selectedMap.GetGPM(), String)
+
+        ' get allowed sizes and apply to setting
+        Dim allowedSizes As Integer = selectedMap.GetSizesForGPM(cmbxGamePlayModes.Text)
+        If Not cbxOverride.Checked Then
+            SetAvailableMapSizes(allowedSizes)
+        Else
+            SetAvailableMapSizes(240)
+        End If
+
+        ' set 32 as default, since most servers run on 32's
+        If (allowedSizes And 32) <> 0 Then
+            selectedMap.SetSize(32)
+        End If
+
+        ' A size other than 16, 32, 64 or 128 leaves the radio buttons as they were.
+        SetMapSizeRadioButton(CInt(selectedMap.GetSize()))
+    End Sub
+
+#End Region
+
+#Region " Server code "
+
+    Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        startServer()
+    End Sub
+
+
+    Private Sub startServer()
+        Dim currMod As bf2Mod = CType(lbxMods.SelectedItem, bf2Mod)
+        ' This runs before the serverUp check, so the maplist and settings files are rewritten on
+        ' stop as well as on start. It must come before the Arguments line, because it fills
+        ' currMod.maplist and currMod.configfile.
+        fixFiles()
+
+        If Not serverUp Then
+            If lvwSelectedMaps.Items.Count < 1 Then
+                MsgBox("Maplist empty, cannot start the server!")
+                Exit Sub
+            End If
+
+            statusPanel1.Text = "Server running..."
+            btnStart.Text = "Stop server"
+            MenuItem4.Text = "Stop server"
+            serverUp = True
+            btnSend.Enabled = True
+            statusPanel4.Text = "0"
+            tbxEvents.AppendText(Chr(13) & Chr(10) & DateTime.Now.ToLongTimeString & " Server started (mod=" & lbxMods.SelectedItem.name & ")")
+
+            serverProcess = New Process()
+            serverProcess.StartInfo.UseShellExecute = True
+            serverProcess.StartInfo.FileName = tbxBF2ExecutablePath.Text
+            ' Example for mod "bf2": +modPath mods/bf2 +config
+            ' "<bf2Path>\mods\bf2\Settings\bfs_run_settings.con" +mapList
+            ' "<...>\bfs_run_maplist.con". The two paths are quoted because they may contain
+            ' spaces. The mod name is not quoted.
+            serverProcess.StartInfo.Arguments = "+modPath mods/" & currMod.ToString & " +config " & Chr(34) & currMod.configfile & Chr(34) & " +mapList " & Chr(34) & currMod.maplist & Chr(34)
+
+            ' The relative "mods/" in +modPath resolves against this working directory.
+            serverProcess.StartInfo.WorkingDirectory = bf2Path
+            ' Exited is raised only when EnableRaisingEvents is True. Without it, PrgmExit never
+            ' runs and the buttons stay in the running state.
+            serverProcess.EnableRaisingEvents = True
+            AddHandler serverProcess.Exited, AddressOf PrgmExit
+            serverProcess.Start()
+        Else
+            ' Set before Kill so that PrgmExit treats the exit as a deliberate stop, even though a
+            ' killed process exits with a non-zero code. PrgmExit clears the flag again.
+            crashallow = True
+            serverProcess.Kill()
+        End If
+    End Sub
+
+    Private Sub restartServer()
+        Dim currMod As bf2Mod = CType(lbxMods.SelectedItem, bf2Mod)
+
+        statusPanel1.Text = "Server running..."
+        btnStart.Text = "Stop server"
+        MenuItem4.Text = "Stop server"
+        serverUp = True
+        btnSend.Enabled = True
+        statusPanel4.Text = "0"
+        tbxEvents.AppendText(Chr(13) & Chr(10) & DateTime.Now.ToLongTimeString & " Server has restarted (mod=" & lbxMods.SelectedItem.name & ")")
+
+        serverProcess = New Process()
+        serverProcess.StartInfo.UseShellExecute = True
+        ' The restart does not call fixFiles. It relaunches with the maplist and config paths from
+        ' the last start, and with bf2_w32ded.exe in bf2Path rather than the path in
+        ' tbxBF2ExecutablePath.
+        serverProcess.StartInfo.FileName = bf2Path & "\bf2_w32ded.exe"
+        serverProcess.StartInfo.Arguments = "+modPath mods/" & currMod.ToString & " +config " & Chr(34) & currMod.configfile & Chr(34) & " +mapList " & Chr(34) & currMod.maplist & Chr(34)
+
+        serverProcess.StartInfo.WorkingDirectory = bf2Path
+        serverProcess.EnableRaisingEvents = True
+        AddHandler serverProcess.Exited, AddressOf PrgmExit
+        serverProcess.Start()
+    End Sub
+
+
+    ''' <summary>
+    ''' Resets uptime and returns the buttons and menu item to the start state.
+    ''' </summary>
+    Private Sub serverStopped()
+        statusPanel1.Text = "No server running"
+        btnStart.Text = "Start server"
+        MenuItem4.Text = "Start server"
+        serverUp = False
+        serverUpTime = 0
+        statusPanel4.Text = "Uptime"
+        btnSend.Enabled = False
+        tbxEvents.AppendText(Chr(13) & Chr(10) & DateTime.Now.ToLongTimeString & " Server stopped")
+    End Sub
+
+
+    Private Sub fixFiles()
+        Dim currMod As bf2Mod = CType(lbxMods.SelectedItem, bf2Mod)
+        ' These names differ from mapList.con, which btnMaplist opens by default, so writing them
+        ' does not replace that file.
+        Dim confFileLoc As String = bf2Path & "\mods\" & currMod.ToString & "\Settings\bfs_run_maplist.con"
+        Dim serFileLoc As String = bf2Path & "\mods\" & currMod.ToString & "\Settings\bfs_run_settings.con"
+
+        Try
+            ' CreateDirectory does nothing if the folder exists. On failure only a message is
+            ' shown, and the saves are still attempted.
+            Directory.CreateDirectory(bf2Path & "\mods\" & currMod.ToString & "\Settings\")
+        Catch e As Exception
+            MsgBox("Error creating/accessing Settings directory in mod " & currMod.ToString)
+        End Try
+
+        saveMaplist(confFileLoc)
+        saveconfig(serFileLoc)
+
+        ' startServer and restartServer build their arguments from these two paths.
+        currMod.maplist = confFileLoc
+        currMod.configfile = serFileLoc
+    End Sub
+
+#End Region
+
+#Region " Events "
+
+    ' crashallow = True means the server was stopped on purpose
+    Private Sub PrgmExit(ByVal sender As Object, ByVal e As EventArgs)
+
+        btnSend.Enabled = False
+        'restart
+        If (sender.ExitCode <> 0) And (Not crashallow) Then
+            tbxEvents.AppendText(Chr(13) & Chr(10) & DateTime.Now.ToLongTimeString & " Server unexpectedly stopped")
+            If cbxRestart.Checked = True Then
+                restartServer()
+            Else
+                tmrMsgBox.Enabled = True
+                serverStopped()
+            End If
+        Else
+            serverStopped()
+            ' Cleared so that the next non-zero exit is treated as a crash again.
+            crashallow = False
+        End If
+
+    End Sub
+
+#End Region
+
+#Region " Menu item and button events "
+
+    Private Sub MenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+        startServer()
+    End Sub
+
+
+    Private Sub MenuModList_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Menu items carry only the mod's text, so the mod is found by matching ToString against
+        ' that text.
+        Dim count As Integer = 0
+        For Each modObj As bf2Mod In lbxMods.Items
+            If modObj.ToString = sender.Text Then
+                lbxMods.SelectedIndex = count
+                lbxMods_SelectedIndexChanged(Nothing, Nothing)
+                Exit For
+            End If
+            count = count + 1
+        Next
+    End Sub
+
+
+    Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim selectedMod As bf2Mod = CType(lbxMods.SelectedItem, bf2Mod)
+        lbxAvailMaps.Items.Clear()
+
+        selectedMod.FindMaps()
+
+        For Each mapObj As Map In selectedMod.maps
+            lbxAvailMaps.Items.Add(mapObj)
+        Next
+
+    End Sub
+
+
+    Private Sub MenuItemExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
+
+
+    Private Sub btnMaplist_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim currMod As bf2Mod = CType(lbxMods.SelectedItem, bf2Mod)
+        Dim confDirLoc As String = bf2Path & "\mods\" & currMod.ToString & "\Settings\"
+        Dim maplistDlg As New OpenFileDialog()
+
+        Try
+            maplistDlg.FileName = confDirLoc & "mapList.con"
+        Catch ex As Exception
+
+        End Try
+
+        maplistDlg.InitialDirectory = confDirLoc
+        maplistDlg.Filter = "maplist (*.con)|*.con|All files (*.*)|*.*"
+        maplistDlg.FilterIndex = 1
+        maplistDlg.RestoreDirectory = True
+
+        If maplistDlg.ShowDialog() = DialogResult.OK Then
+            Dim strFullPath As String
+            strFullPath = maplistDlg.FileName
+
+            If Not strFullPath Is Nothing Then
+                GetMaplist(strFullPath)
+                ' Remembered only after a file was chosen and loaded.
+                mapListFilePath = strFullPath
+            End If
+        End If
+    End Sub
+
+#End Region
+
+End Class
