@@ -12,7 +12,7 @@ Partial Public Class Form1
 
 #Region " Startup - Form1_Load event, executable selection "
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lbxMods.Enabled = False
         btnStart.Enabled = False
 
@@ -785,6 +785,113 @@ Partial Public Class Form1
                 mapListFilePath = strFullPath
             End If
         End If
+    End Sub
+
+#End Region
+
+#Region " Maplist and settings files "
+
+    ''' <summary>
+    ''' Writes the ticked rows of the rotation, top to bottom, as the server's maplist file.
+    ''' </summary>
+    Public Sub saveMaplist(ByVal path As String)
+        Dim sw As New StreamWriter(path, False)
+        For Each mapItem As ListViewItem In lvwSelectedMaps.Items
+            If mapItem.Checked Then
+                sw.WriteLine("mapList.append " & mapItem.Text & " " & mapItem.SubItems(2).Text & " " & mapItem.SubItems(1).Text)
+            End If
+        Next
+        sw.Close()
+    End Sub
+
+
+    ''' <summary>
+    ''' Replaces the rotation with the mapList.append lines of a maplist file, in file order. A map
+    ''' the selected mod doesn't have gets a placeholder Map.
+    ''' </summary>
+    Public Sub GetMaplist(ByVal path As String)
+        Dim currMod As bf2Mod = CType(lbxMods.SelectedItem, bf2Mod)
+        Dim parts As String(), size As Integer
+
+        lvwSelectedMaps.Items.Clear()
+        For Each line As String In File.ReadAllLines(path)
+            parts = line.Split(New Char() {" "c, Chr(9)}, StringSplitOptions.RemoveEmptyEntries)
+            ' The size column must stay a whole number, so a line without one is skipped.
+            If parts.Length < 4 OrElse parts(0).ToLower <> "maplist.append" OrElse Not Integer.TryParse(parts(3), size) Then
+                Continue For
+            End If
+
+            Dim mapItem As New ListViewItem
+            mapItem.Tag = New Map(parts(1))
+            For Each mapObj As Map In currMod.maps
+                If mapObj.name.ToLower = parts(1).ToLower Then mapItem.Tag = mapObj
+            Next
+            mapItem.Checked = True
+            mapItem.Text = parts(1)
+            mapItem.SubItems.Add(size.ToString)
+            mapItem.SubItems.Add(parts(2))
+            lvwSelectedMaps.Items.Add(mapItem)
+        Next
+    End Sub
+
+
+    ''' <summary>
+    ''' The server's settings in file order: each sv. name followed by the control that holds it.
+    ''' timeLimit is held by nrhour, nrmin and nrsec together.
+    ''' </summary>
+    Private Function ConfigSettings() As Object()
+        Return New Object() { _
+            "serverName", tbxServername, "password", tbxPwd, "internet", cbxInternet, "serverIP", tbxIP, _
+            "serverPort", tbxPort, "gameSpyPort", tbxGameSpy, "allowNATNegotiation", cbxNAT, "interfaceIP", tbxIIP, _
+            "welcomeMessage", tbxWelcome, "punkBuster", cbxPunk, "maxPlayers", nrmaxnrplayers, _
+            "numReservedSlots", nrreservedslots, "adminScript", tbxAdminscript, "sponsorText", tbxSponsortext, _
+            "sponsorLogoURL", tbxsponsorlogo, "communityLogoURL", tbxcommunitylogo, "radioSpamInterval", nrspaminterval, _
+            "radioMaxSpamFlagCount", nrmaxspamflagcount, "radioBlockedDurationTime", nrblockedtime, _
+            "numPlayersNeededToStart", nrplayersneeded, "notEnoughPlayersRestartDelay", nrenoughplayersdelay, _
+            "startDelay", nrstartdelay, "endDelay", nrenddelay, "spawnTime", nrspawn, "manDownTime", nrmandown, _
+            "endOfRoundDelay", nrendrounddelay, "ticketRatio", nrTicketratio, "roundsPerMap", nrrndspermap, _
+            "timeBeforeRestartMap", nrtimemaprestart, "teamRatioPercent", nrteamratio, "timeLimit", nrhour, _
+            "scoreLimit", nrscorelimit, "soldierFriendlyFire", nrsoldierff, "vehicleFriendlyFire", nrvehicleff, _
+            "soldierSplashFriendlyFire", nrsoldiersplashff, "vehicleSplashFriendlyFire", nrvehiclesplashff, _
+            "friendlyFireWithMines", cbxFFMines, "autoBalanceTeam", cbxautobalance, "tkPunishEnabled", cbxpunish, _
+            "tkNumPunishToKick", nrpunishtokick, "tkPunishByDefault", cbxdefaultpunish, "votingEnabled", cbxvoting, _
+            "voteTime", nrvotetime, "minPlayersForVoting", nrplayersneededvote, "teamVoteOnly", cbxTeamVote, _
+            "hitIndicator", cbxIndicator, "allowFreeCam", cbxFreecam, "allowExternalViews", cbxExternal, _
+            "allowNoseCam", cbxNoseCam, "useGlobalRank", cbxRank, "useGlobalUnlocks", cbxUnlock, _
+            "voipEnabled", cbxVOIPenable, "voipQuality", nrVOIPquality, "voipSharedPassword", tbxVOIPSharedPwd, _
+            "voipServerRemote", cbxVOIPremote, "voipServerRemoteIP", tbxVOIPRemoteIP, "voipServerPort", tbxVOIPServerPort, _
+            "voipBFClientPort", tbxVOIPBFClientPort, "voipBFServerPort", tbxVOIPBFServerPort, "autoRecord", cbxAutorecord, _
+            "demoQuality", nrDemoQuality, "demoIndexURL", tbxIndexURL, "demoDownloadURL", tbxDownloadURL, _
+            "autoDemoHook", tbxdemohook, "coopBotRatio", nrbotratio, "coopBotCount", nrbotcount, _
+            "coopBotDifficulty", nrbotdifficulty}
+    End Function
+
+
+    ''' <summary>
+    ''' Writes every setting as the server's settings file: text in quotes, a port as typed, a
+    ''' check box as 1 or 0, a number bare and the time limit in seconds.
+    ''' </summary>
+    Public Sub saveconfig(ByVal path As String)
+        Dim settings As Object() = ConfigSettings()
+        Dim sw As New StreamWriter(path, False)
+        Dim name As String, value As String, i As Integer
+
+        For i = 0 To settings.Length - 1 Step 2
+            name = settings(i)
+            If name = "timeLimit" Then
+                value = (nrhour.Value * 3600 + nrmin.Value * 60 + nrsec.Value).ToString
+            ElseIf TypeOf settings(i + 1) Is CheckBox Then
+                value = IIf(settings(i + 1).Checked, "1", "0")
+            ElseIf TypeOf settings(i + 1) Is NumericUpDown Then
+                value = settings(i + 1).Value.ToString
+            ElseIf name.EndsWith("Port") Then
+                value = settings(i + 1).Text
+            Else
+                value = Chr(34) & settings(i + 1).Text & Chr(34)
+            End If
+            sw.WriteLine("sv." & name & " " & value)
+        Next
+        sw.Close()
     End Sub
 
 #End Region
