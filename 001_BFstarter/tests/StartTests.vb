@@ -1,0 +1,31 @@
+Public Class StartTests
+
+    <Fact>
+    Sub LoadFromExePathListsTheModsAndTheFirstModsMaps()
+        Using inst As New TestInstall()
+            Dim f As New Form1()
+            f.LoadFromExePath(inst.ExePath)
+
+            Dim mods = f.lbxMods.Items.Cast(Of bf2Mod)().Select(Function(m) m.name).ToList()
+            mods.Sort()
+            Assert.Equal(New String() {"alpha", "beta"}, mods)
+            Assert.Equal(0, f.lbxMods.SelectedIndex)
+            Assert.True(f.btnStart.Enabled)
+
+            Dim first As bf2Mod = f.lbxMods.Items(0)
+            Dim maps = f.lbxAvailMaps.Items.Cast(Of Map)().ToList()
+            If first.name = "alpha" Then
+                Dim dunes As Map = maps.Single(Function(m) m.name = "dunes")
+                Assert.Equal(2, maps.Count)
+                Assert.Equal(New String() {"gpm_cq", "gpm_coop"}, dunes.gpms)
+                Assert.Equal(48, dunes.GetSizesForGPM("gpm_cq"))
+                Assert.Equal(16, dunes.GetSizesForGPM("gpm_coop"))
+            Else
+                Assert.Equal("canyon", maps.Single().name)
+                Assert.Equal(96, maps.Single().GetSizesForGPM("gpm_cq"))
+            End If
+            f.Dispose()
+        End Using
+    End Sub
+
+End Class
