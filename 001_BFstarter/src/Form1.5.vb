@@ -198,13 +198,16 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub btnAddMap_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnAddMap_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAddMap.Click
         addMaps()
     End Sub
 
 
-    Private Sub lvwSelectedMaps_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lvwSelectedMaps_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvwSelectedMaps.SelectedIndexChanged
         cmbxGamePlayModes.Enabled = True
+        mapavail = False
+        cbxAvailMaps.Checked = False
+        cbxSelMaps.Checked = True
 
         If lvwSelectedMaps.SelectedItems Is Nothing OrElse lvwSelectedMaps.SelectedItems.Count = 0 Then
             Exit Sub
@@ -334,7 +337,7 @@ Partial Public Class Form1
         rbtnMapSize128.Enabled = (sint And 128) <> 0
     End Sub
 
-    Private Sub rbtnMapSize_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rbtnMapSize_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnMapSize16.CheckedChanged, rbtnMapSize32.CheckedChanged, rbtnMapSize64.CheckedChanged, rbtnMapSize128.CheckedChanged
         If Not sender.checked = False Then ' we only want the new value (not each radio button's old state)
             ' mapavail picks the target of the edit. False changes the highlighted row in the
             ' rotation list, True changes the Map object selected in the available list.
@@ -370,7 +373,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub cmbxGamePlayModes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbxGamePlayModes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbxGamePlayModes.SelectedIndexChanged
 
         If Not mapavail Then
 
@@ -426,7 +429,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub cmbxGamePlayModes_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmbxGamePlayModes_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbxGamePlayModes.TextChanged
         ' Typed text only counts as a mode when override is on. A typed mode has no known sizes,
         ' so all four are enabled.
         If Not cbxOverride.Checked Then
@@ -479,16 +482,20 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub lbxAvailMaps_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbxAvailMaps_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbxAvailMaps.DoubleClick
         addMaps()
     End Sub
 
     Private Sub addMaps()
-        If lbxAvailMaps.SelectedItems Is Nothing Or lbxAvailMaps.SelectedItems.Count = 0 Then
+        addMaps(lbxAvailMaps.SelectedItems)
+    End Sub
+
+    Private Sub addMaps(ByVal maps As IList)
+        If maps Is Nothing Or maps.Count = 0 Then
             Exit Sub
         End If
 
-        For Each selectedMap As Map In lbxAvailMaps.SelectedItems
+        For Each selectedMap As Map In maps
             ' Maps named "Error" are never added to the rotation.
             If selectedMap.name = "Error" Then
                 Continue For
@@ -528,8 +535,11 @@ Partial Public Class Form1
 
 #Region " Available maps "
 
-    Private Sub lbxAvailMaps_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbxAvailMaps_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbxAvailMaps.SelectedIndexChanged
         cmbxGamePlayModes.Enabled = True
+        mapavail = True
+        cbxAvailMaps.Checked = True
+        cbxSelMaps.Checked = False
 
         If lbxAvailMaps.SelectedItems Is Nothing OrElse lbxAvailMaps.SelectedItems.Count = 0 Then
             Exit Sub
@@ -741,7 +751,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
         Dim selectedMod As bf2Mod = CType(lbxMods.SelectedItem, bf2Mod)
         lbxAvailMaps.Items.Clear()
 
@@ -759,23 +769,10 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub btnMaplist_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim currMod As bf2Mod = CType(lbxMods.SelectedItem, bf2Mod)
-        Dim confDirLoc As String = bf2Path & "\mods\" & currMod.ToString & "\Settings\"
+    Private Sub btnMaplist_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMaplist.Click
         Dim maplistDlg As New OpenFileDialog()
 
-        Try
-            maplistDlg.FileName = confDirLoc & "mapList.con"
-        Catch ex As Exception
-
-        End Try
-
-        maplistDlg.InitialDirectory = confDirLoc
-        maplistDlg.Filter = "maplist (*.con)|*.con|All files (*.*)|*.*"
-        maplistDlg.FilterIndex = 1
-        maplistDlg.RestoreDirectory = True
-
-        If maplistDlg.ShowDialog() = DialogResult.OK Then
+        If ShowConFileDialog(maplistDlg, "mapList.con", "maplist") = DialogResult.OK Then
             Dim strFullPath As String
             strFullPath = maplistDlg.FileName
 
@@ -785,6 +782,89 @@ Partial Public Class Form1
                 mapListFilePath = strFullPath
             End If
         End If
+    End Sub
+
+
+    Private Sub btnMaplistsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMaplistsave.Click
+        Dim maplistDlg As New SaveFileDialog()
+
+        If ShowConFileDialog(maplistDlg, "mapList.con", "maplist") = DialogResult.OK Then
+            saveMaplist(maplistDlg.FileName)
+            mapListFilePath = maplistDlg.FileName
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Shows an open or save dialog for a .con file, starting at fileName in the selected mod's
+    ''' Settings folder.
+    ''' </summary>
+    Private Function ShowConFileDialog(ByVal maplistDlg As FileDialog, ByVal fileName As String, ByVal filterName As String) As DialogResult
+        Dim currMod As bf2Mod = CType(lbxMods.SelectedItem, bf2Mod)
+        Dim confDirLoc As String = bf2Path & "\mods\" & currMod.ToString & "\Settings\"
+
+        Try
+            maplistDlg.FileName = confDirLoc & fileName
+        Catch ex As Exception
+
+        End Try
+
+        maplistDlg.InitialDirectory = confDirLoc
+        maplistDlg.Filter = filterName & " (*.con)|*.con|All files (*.*)|*.*"
+        maplistDlg.FilterIndex = 1
+        maplistDlg.RestoreDirectory = True
+
+        Return maplistDlg.ShowDialog()
+    End Function
+
+
+    Private Sub btnAddAllMaps_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddAllMaps.Click
+        addMaps(lbxAvailMaps.Items)
+    End Sub
+
+
+    Private Sub btnRemoveMap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveMap.Click
+        If lvwSelectedMaps.SelectedItems.Count = 0 Then
+            Exit Sub
+        End If
+        lvwSelectedMaps.SelectedItems(0).Remove()
+    End Sub
+
+
+    Private Sub btnRemoveAllMaps_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveAllMaps.Click
+        lvwSelectedMaps.Items.Clear()
+    End Sub
+
+
+    Private Sub btnListUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnListUp.Click
+        MoveSelectedMap(-1)
+    End Sub
+
+
+    Private Sub btnListDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnListDown.Click
+        MoveSelectedMap(1)
+    End Sub
+
+
+    ''' <summary>
+    ''' Moves the highlighted rotation row by offset places and keeps it highlighted. A move past
+    ''' either end does nothing.
+    ''' </summary>
+    Private Sub MoveSelectedMap(ByVal offset As Integer)
+        If lvwSelectedMaps.SelectedItems.Count = 0 Then
+            Exit Sub
+        End If
+
+        Dim mapItem As ListViewItem = lvwSelectedMaps.SelectedItems(0)
+        Dim newIndex As Integer = mapItem.Index + offset
+        If newIndex < 0 Or newIndex >= lvwSelectedMaps.Items.Count Then
+            Exit Sub
+        End If
+
+        lvwSelectedMaps.Items.Remove(mapItem)
+        lvwSelectedMaps.Items.Insert(newIndex, mapItem)
+        mapItem.Selected = True
+        lvwSelectedMaps.Focus()
     End Sub
 
 #End Region

@@ -1,10 +1,9 @@
 Public Class StartTests
 
     <Fact>
-    Sub LoadFromExePathListsTheModsAndTheFirstModsMaps()
-        Using inst As New TestInstall()
-            Dim f As New Form1()
-            f.LoadFromExePath(inst.ExePath)
+    Sub TheSavedExeIsLoadedWithItsModsAndTheFirstModsMaps()
+        Using inst As New TestInstall(Nothing)
+            Dim f As Form1 = inst.Form
 
             Dim mods = f.lbxMods.Items.Cast(Of bf2Mod)().Select(Function(m) m.name).ToList()
             mods.Sort()
@@ -24,7 +23,6 @@ Public Class StartTests
                 Assert.Equal("canyon", maps.Single().name)
                 Assert.Equal(96, maps.Single().GetSizesForGPM("gpm_cq"))
             End If
-            f.Dispose()
         End Using
     End Sub
 
