@@ -188,6 +188,10 @@ Partial Public Class Form1
 
         statusPanel2.Text = statusModName & selectedMod.ToString
 
+        If cbxUseModSettings.Checked Then
+            UseModSettingsFile()
+        End If
+
         ' check the menu item of the selected mod
         For Each modMenuItem As MenuItem In MenuItem5.MenuItems
             modMenuItem.Checked = False
@@ -972,6 +976,113 @@ Partial Public Class Form1
             sw.WriteLine("sv." & name & " " & value)
         Next
         sw.Close()
+    End Sub
+
+
+    ''' <summary>
+    ''' Reads a settings file as saveconfig writes it back into the controls. Names are matched
+    ''' without case; lines with other names, and values that don't convert, leave the controls as
+    ''' they were.
+    ''' </summary>
+    Public Sub loadconfig(ByVal path As String)
+        Dim settings As Object() = ConfigSettings()
+        Dim name As String, value As String, i As Integer, n As Decimal
+
+        For Each line As String In File.ReadAllLines(path)
+            line = line.Trim()
+            If line.IndexOf(" ") < 0 Then
+                Continue For
+            End If
+            name = line.Substring(0, line.IndexOf(" "))
+            value = line.Substring(line.IndexOf(" ") + 1).Trim().Trim(Chr(34))
+
+            For i = 0 To settings.Length - 1 Step 2
+                If String.Compare(name, "sv." & settings(i), True) <> 0 Then
+                    Continue For
+                End If
+                If TypeOf settings(i + 1) Is TextBox Then
+                    settings(i + 1).Text = value
+                ElseIf Decimal.TryParse(value, n) Then
+                    If settings(i) = "timeLimit" Then
+                        SetNumber(nrhour, Math.Floor(n / 3600))
+                        SetNumber(nrmin, Math.Floor(n / 60) Mod 60)
+                        SetNumber(nrsec, n Mod 60)
+                    ElseIf TypeOf settings(i + 1) Is CheckBox Then
+                        settings(i + 1).Checked = (n <> 0)
+                    Else
+                        SetNumber(settings(i + 1), n)
+                    End If
+                End If
+            Next
+        Next
+    End Sub
+
+
+    ''' <summary>
+    ''' Assigns n to a NumericUpDown, brought into its Minimum..Maximum range first.
+    ''' </summary>
+    Private Sub SetNumber(ByVal nr As NumericUpDown, ByVal n As Decimal)
+        nr.Value = Math.Min(Math.Max(n, nr.Minimum), nr.Maximum)
+    End Sub
+
+
+    ''' <summary>
+    ''' Makes path the current settings file, the one that Save File writes.
+    ''' </summary>
+    Private Sub SetConfigFile(ByVal path As String)
+        configFilePath = path
+        lblSettingsFilePath.Text = path
+        btnSaveconfig.Enabled = True
+    End Sub
+
+
+    ''' <summary>
+    ''' The selected mod's Settings\ServerSettings.con becomes the current settings file, and is
+    ''' read where it exists.
+    ''' </summary>
+    Private Sub UseModSettingsFile()
+        If lbxMods.SelectedItem Is Nothing Then
+            Exit Sub
+        End If
+        Dim modSettingsDir As String = bf2Path & "\mods\" & lbxMods.SelectedItem.ToString & "\Settings\"
+        ' Made as fixFiles makes it, so that Save File can write there.
+        Directory.CreateDirectory(modSettingsDir)
+        If File.Exists(modSettingsDir & "ServerSettings.con") Then
+            loadconfig(modSettingsDir & "ServerSettings.con")
+        End If
+        SetConfigFile(modSettingsDir & "ServerSettings.con")
+    End Sub
+
+
+    Private Sub cbxUseModSettings_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxUseModSettings.CheckedChanged
+        If cbxUseModSettings.Checked Then
+            UseModSettingsFile()
+        End If
+    End Sub
+
+
+    Private Sub btnLoadconfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadconfig.Click
+        Dim configDlg As New OpenFileDialog()
+
+        If ShowConFileDialog(configDlg, "ServerSettings.con", "settings") = DialogResult.OK Then
+            loadconfig(configDlg.FileName)
+            SetConfigFile(configDlg.FileName)
+        End If
+    End Sub
+
+
+    Private Sub btnSaveconfigas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveconfigas.Click
+        Dim configDlg As New SaveFileDialog()
+
+        If ShowConFileDialog(configDlg, "ServerSettings.con", "settings") = DialogResult.OK Then
+            saveconfig(configDlg.FileName)
+            SetConfigFile(configDlg.FileName)
+        End If
+    End Sub
+
+
+    Private Sub btnSaveconfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveconfig.Click
+        saveconfig(configFilePath)
     End Sub
 
 #End Region
