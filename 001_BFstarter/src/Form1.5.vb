@@ -154,6 +154,7 @@ Partial Public Class Form1
         modList = modsDir.GetDirectories()
 
         lbxMods.Items.Clear()
+        MenuItem5.MenuItems.Clear()
 
         For Each modsDir In modList
             Dim newMod As New bf2Mod(modsDir)
@@ -524,7 +525,7 @@ Partial Public Class Form1
 
 #Region " Timer elapsed event "
 
-    Private Sub timer_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs)
+    Private Sub timer_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles timer.Elapsed
         statusPanel3.Text = DateTime.Now.ToLongTimeString
 
         If serverUp Then
@@ -592,7 +593,7 @@ Partial Public Class Form1
 
 #Region " Server code "
 
-    Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
         startServer()
     End Sub
 
@@ -632,6 +633,8 @@ Partial Public Class Form1
             ' Exited is raised only when EnableRaisingEvents is True. Without it, PrgmExit never
             ' runs and the buttons stay in the running state.
             serverProcess.EnableRaisingEvents = True
+            ' Exited is handed to the form's thread, since PrgmExit changes controls.
+            serverProcess.SynchronizingObject = Me
             AddHandler serverProcess.Exited, AddressOf PrgmExit
             serverProcess.Start()
         Else
@@ -663,6 +666,7 @@ Partial Public Class Form1
 
         serverProcess.StartInfo.WorkingDirectory = bf2Path
         serverProcess.EnableRaisingEvents = True
+        serverProcess.SynchronizingObject = Me
         AddHandler serverProcess.Exited, AddressOf PrgmExit
         serverProcess.Start()
     End Sub
@@ -710,6 +714,10 @@ Partial Public Class Form1
 
 #Region " Events "
 
+    Private Sub tmrMsgBox_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles tmrMsgBox.Elapsed
+        MsgBox("The server stopped unexpectedly", MsgBoxStyle.Exclamation)
+    End Sub
+
     ' crashallow = True means the server was stopped on purpose
     Private Sub PrgmExit(ByVal sender As Object, ByVal e As EventArgs)
 
@@ -735,7 +743,7 @@ Partial Public Class Form1
 
 #Region " Menu item and button events "
 
-    Private Sub MenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub MenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem4.Click
         startServer()
     End Sub
 
@@ -768,8 +776,33 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub MenuItemExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItemExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
         Me.Close()
+    End Sub
+
+
+    Private Sub MenuItemAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+        MsgBox("BFStarter" & Chr(13) & Chr(10) & "Starts and watches a dedicated server", MsgBoxStyle.Information, "About BFStarter")
+    End Sub
+
+
+    ''' <summary>
+    ''' Brings the server's window to the front and types the command and Enter into it.
+    ''' </summary>
+    Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
+        Try
+            ' SW_RESTORE; the result only tells whether the window was visible before.
+            ShowWindow(serverProcess.MainWindowHandle, 9)
+            If Not SetForegroundWindow(serverProcess.MainWindowHandle) Then
+                MsgBox("Cannot bring the server window to the front", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+            ' Characters that SendKeys reads as keys of its own are put in braces.
+            SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(tbxCommand.Text, "[+^%~(){}\[\]]", "{$0}") & "{ENTER}")
+            tbxEvents.AppendText(Chr(13) & Chr(10) & DateTime.Now.ToLongTimeString & " Command sent: " & tbxCommand.Text)
+        Catch ex As Exception
+            MsgBox("Cannot send the command to the server: " & ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
 

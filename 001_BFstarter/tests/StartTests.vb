@@ -26,4 +26,18 @@ Public Class StartTests
         End Using
     End Sub
 
+    <Fact>
+    Sub ChoosingTheExeAgainListsEachModOnceInTheMenu()
+        Using inst As New TestInstall()
+            Dim f As Form1 = inst.Form
+            f.LoadFromExePath(inst.ExePath)
+
+            Dim items = f.MenuItem5.MenuItems.Cast(Of MenuItem)().ToList()
+            Assert.Equal(New String() {"alpha", "beta"}, items.Select(Function(m) m.Text).OrderBy(Function(t) t))
+            items.Single(Function(m) m.Text = "beta").PerformClick()
+            Assert.Equal("beta", f.lbxMods.SelectedItem.ToString())
+            Assert.Equal("canyon", f.lbxAvailMaps.Items(0).ToString())
+        End Using
+    End Sub
+
 End Class
