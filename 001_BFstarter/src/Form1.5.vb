@@ -836,22 +836,22 @@ Partial Public Class Form1
     ''' Shows an open or save dialog for a .con file, starting at fileName in the selected mod's
     ''' Settings folder.
     ''' </summary>
-    Private Function ShowConFileDialog(ByVal maplistDlg As FileDialog, ByVal fileName As String, ByVal filterName As String) As DialogResult
+    Private Function ShowConFileDialog(ByVal conDlg As FileDialog, ByVal fileName As String, ByVal filterName As String) As DialogResult
         Dim currMod As bf2Mod = CType(lbxMods.SelectedItem, bf2Mod)
         Dim confDirLoc As String = bf2Path & "\mods\" & currMod.ToString & "\Settings\"
 
         Try
-            maplistDlg.FileName = confDirLoc & fileName
+            conDlg.FileName = confDirLoc & fileName
         Catch ex As Exception
 
         End Try
 
-        maplistDlg.InitialDirectory = confDirLoc
-        maplistDlg.Filter = filterName & " (*.con)|*.con|All files (*.*)|*.*"
-        maplistDlg.FilterIndex = 1
-        maplistDlg.RestoreDirectory = True
+        conDlg.InitialDirectory = confDirLoc
+        conDlg.Filter = filterName & " (*.con)|*.con|All files (*.*)|*.*"
+        conDlg.FilterIndex = 1
+        conDlg.RestoreDirectory = True
 
-        Return maplistDlg.ShowDialog()
+        Return conDlg.ShowDialog()
     End Function
 
 
