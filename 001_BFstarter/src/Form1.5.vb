@@ -1019,15 +1019,16 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub loadconfig(ByVal path As String)
         Dim settings As Object() = ConfigSettings()
-        Dim name As String, value As String, i As Integer, n As Decimal
+        Dim name As String, value As String, i As Integer, space As Integer, n As Decimal
 
         For Each line As String In File.ReadAllLines(path)
             line = line.Trim()
-            If line.IndexOf(" ") < 0 Then
+            space = line.IndexOf(" ")
+            If space < 0 Then
                 Continue For
             End If
-            name = line.Substring(0, line.IndexOf(" "))
-            value = line.Substring(line.IndexOf(" ") + 1).Trim().Trim(Chr(34))
+            name = line.Substring(0, space)
+            value = line.Substring(space + 1).Trim().Trim(Chr(34))
 
             For i = 0 To settings.Length - 1 Step 2
                 If String.Compare(name, "sv." & settings(i), True) <> 0 Then
