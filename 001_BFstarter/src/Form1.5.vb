@@ -827,7 +827,6 @@ Partial Public Class Form1
 
         If ShowConFileDialog(maplistDlg, "mapList.con", "maplist") = DialogResult.OK Then
             saveMaplist(maplistDlg.FileName)
-            mapListFilePath = maplistDlg.FileName
         End If
     End Sub
 
