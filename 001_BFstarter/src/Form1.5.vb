@@ -151,7 +151,12 @@ Partial Public Class Form1
         Dim modsDir As New DirectoryInfo(modsDirPath)
         Dim modList() As DirectoryInfo
 
-        modList = modsDir.GetDirectories()
+        ' A folder without a mods subfolder has no mods to list.
+        If modsDir.Exists Then
+            modList = modsDir.GetDirectories()
+        Else
+            modList = New DirectoryInfo() {}
+        End If
 
         lbxMods.Items.Clear()
         MenuItem5.MenuItems.Clear()

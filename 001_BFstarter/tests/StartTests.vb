@@ -40,4 +40,19 @@ Public Class StartTests
         End Using
     End Sub
 
+    <Fact>
+    Sub AnExeInAFolderWithoutModsListsNoModsAndLeavesStartOff()
+        Using inst As New TestInstall()
+            Dim f As Form1 = inst.Form
+            Dim exe As String = Path.Combine(inst.Root, "bin", "bf2_w32ded.exe")
+            Directory.CreateDirectory(Path.GetDirectoryName(exe))
+            File.WriteAllText(exe, "")
+            f.LoadFromExePath(exe)
+
+            Assert.Equal(0, f.lbxMods.Items.Count)
+            Assert.Equal(0, f.MenuItem5.MenuItems.Count)
+            Assert.False(f.btnStart.Enabled)
+        End Using
+    End Sub
+
 End Class
