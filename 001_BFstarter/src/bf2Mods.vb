@@ -20,7 +20,7 @@ Public Class Map
     Public name As String, sizes As Short, gpms As String() = Nothing, curgpm As String, cursize As Integer
     Public flavors As MapFlavor() = Nothing
     Public Sub AddGpmNoRepeat(ByVal gpmStr As String)
-        If Not gpms Is Nothing AndAlso Array.IndexOf(gpms, gpmStr.ToLower) > -1 Then Exit Sub
+        If Not gpms Is Nothing AndAlso Array.IndexOf(gpms, gpmStr) > -1 Then Exit Sub
         Dim i As Integer = 0
         If Not gpms Is Nothing Then i = gpms.Length
         ReDim Preserve gpms(i)
