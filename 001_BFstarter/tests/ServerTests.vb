@@ -24,6 +24,8 @@ Public Class ServerTests
 
     Shared Sub StartWithAllMaps(ByVal inst As TestInstall)
         Dim f As Form1 = inst.Form
+        ' The server's exit must reach the form on its own thread, as a user's run needs.
+        Control.CheckForIllegalCrossThreadCalls = True
         AddServer(inst)
         f.TabControl.SelectedTab = f.tabMaplist
         f.btnAddAllMaps.PerformClick()
