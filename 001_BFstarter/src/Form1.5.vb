@@ -605,6 +605,9 @@ Partial Public Class Form1
 
     Private Sub startServer()
         Dim currMod As bf2Mod = CType(lbxMods.SelectedItem, bf2Mod)
+        If currMod Is Nothing Then
+            Exit Sub
+        End If
         ' This runs before the serverUp check, so the maplist and settings files are rewritten on
         ' stop as well as on start. It must come before the Arguments line, because it fills
         ' currMod.maplist and currMod.configfile.
@@ -770,6 +773,9 @@ Partial Public Class Form1
 
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
         Dim selectedMod As bf2Mod = CType(lbxMods.SelectedItem, bf2Mod)
+        If selectedMod Is Nothing Then
+            Exit Sub
+        End If
         lbxAvailMaps.Items.Clear()
 
         selectedMod.FindMaps()
@@ -838,10 +844,13 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Shows an open or save dialog for a .con file, starting at fileName in the selected mod's
-    ''' Settings folder.
+    ''' Settings folder. With no mod selected it shows nothing and returns Cancel.
     ''' </summary>
     Private Function ShowConFileDialog(ByVal conDlg As FileDialog, ByVal fileName As String, ByVal filterName As String) As DialogResult
         Dim currMod As bf2Mod = CType(lbxMods.SelectedItem, bf2Mod)
+        If currMod Is Nothing Then
+            Return DialogResult.Cancel
+        End If
         Dim confDirLoc As String = bf2Path & "\mods\" & currMod.ToString & "\Settings\"
 
         Try

@@ -41,7 +41,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Sub AnExeInAFolderWithoutModsListsNoModsAndLeavesStartOff()
+    Sub AnExeInAFolderWithoutModsListsNoModsAndWhatNeedsAModDoesNothing()
         Using inst As New TestInstall()
             Dim f As Form1 = inst.Form
             Dim exe As String = Path.Combine(inst.Root, "bin", "bf2_w32ded.exe")
@@ -52,6 +52,13 @@ Public Class StartTests
             Assert.Equal(0, f.lbxMods.Items.Count)
             Assert.Equal(0, f.MenuItem5.MenuItems.Count)
             Assert.False(f.btnStart.Enabled)
+
+            ' Without a mod, what needs one does nothing.
+            f.MenuItem4.PerformClick()
+            Assert.Equal("No server running", f.statusPanel1.Text)
+            f.TabControl.SelectedTab = f.tabMaplist
+            f.btnRefresh.PerformClick()
+            f.btnMaplist.PerformClick()
         End Using
     End Sub
 
