@@ -625,7 +625,7 @@ Partial Public Class Form1
             serverUp = True
             btnSend.Enabled = True
             statusPanel4.Text = "0"
-            tbxEvents.AppendText(Chr(13) & Chr(10) & DateTime.Now.ToLongTimeString & " Server started (mod=" & lbxMods.SelectedItem.name & ")")
+            tbxEvents.AppendText(vbCrLf & DateTime.Now.ToLongTimeString & " Server started (mod=" & lbxMods.SelectedItem.name & ")")
 
             serverProcess = New Process()
             serverProcess.StartInfo.UseShellExecute = True
@@ -634,7 +634,7 @@ Partial Public Class Form1
             ' "<bf2Path>\mods\bf2\Settings\bfs_run_settings.con" +mapList
             ' "<...>\bfs_run_maplist.con". The two paths are quoted because they may contain
             ' spaces. The mod name is not quoted.
-            serverProcess.StartInfo.Arguments = "+modPath mods/" & currMod.ToString & " +config " & Chr(34) & currMod.configfile & Chr(34) & " +mapList " & Chr(34) & currMod.maplist & Chr(34)
+            serverProcess.StartInfo.Arguments = "+modPath mods/" & currMod.ToString & " +config " & ControlChars.Quote & currMod.configfile & ControlChars.Quote & " +mapList " & ControlChars.Quote & currMod.maplist & ControlChars.Quote
 
             ' The relative "mods/" in +modPath resolves against this working directory.
             serverProcess.StartInfo.WorkingDirectory = bf2Path
@@ -662,7 +662,7 @@ Partial Public Class Form1
         serverUp = True
         btnSend.Enabled = True
         statusPanel4.Text = "0"
-        tbxEvents.AppendText(Chr(13) & Chr(10) & DateTime.Now.ToLongTimeString & " Server has restarted (mod=" & lbxMods.SelectedItem.name & ")")
+        tbxEvents.AppendText(vbCrLf & DateTime.Now.ToLongTimeString & " Server has restarted (mod=" & lbxMods.SelectedItem.name & ")")
 
         serverProcess = New Process()
         serverProcess.StartInfo.UseShellExecute = True
@@ -670,7 +670,7 @@ Partial Public Class Form1
         ' the last start, and with bf2_w32ded.exe in bf2Path rather than the path in
         ' tbxBF2ExecutablePath.
         serverProcess.StartInfo.FileName = bf2Path & "\bf2_w32ded.exe"
-        serverProcess.StartInfo.Arguments = "+modPath mods/" & currMod.ToString & " +config " & Chr(34) & currMod.configfile & Chr(34) & " +mapList " & Chr(34) & currMod.maplist & Chr(34)
+        serverProcess.StartInfo.Arguments = "+modPath mods/" & currMod.ToString & " +config " & ControlChars.Quote & currMod.configfile & ControlChars.Quote & " +mapList " & ControlChars.Quote & currMod.maplist & ControlChars.Quote
 
         serverProcess.StartInfo.WorkingDirectory = bf2Path
         serverProcess.EnableRaisingEvents = True
@@ -691,7 +691,7 @@ Partial Public Class Form1
         serverUpTime = 0
         statusPanel4.Text = "Uptime"
         btnSend.Enabled = False
-        tbxEvents.AppendText(Chr(13) & Chr(10) & DateTime.Now.ToLongTimeString & " Server stopped")
+        tbxEvents.AppendText(vbCrLf & DateTime.Now.ToLongTimeString & " Server stopped")
     End Sub
 
 
@@ -732,7 +732,7 @@ Partial Public Class Form1
         btnSend.Enabled = False
         'restart
         If (sender.ExitCode <> 0) And (Not crashallow) Then
-            tbxEvents.AppendText(Chr(13) & Chr(10) & DateTime.Now.ToLongTimeString & " Server unexpectedly stopped")
+            tbxEvents.AppendText(vbCrLf & DateTime.Now.ToLongTimeString & " Server unexpectedly stopped")
             If cbxRestart.Checked = True Then
                 restartServer()
             Else
@@ -793,7 +793,7 @@ Partial Public Class Form1
 
 
     Private Sub MenuItemAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
-        MsgBox("BFStarter" & Chr(13) & Chr(10) & "Starts and watches a dedicated server", MsgBoxStyle.Information, "About BFStarter")
+        MsgBox("BFStarter" & vbCrLf & "Starts and watches a dedicated server", MsgBoxStyle.Information, "About BFStarter")
     End Sub
 
 
@@ -810,7 +810,7 @@ Partial Public Class Form1
             End If
             ' Characters that SendKeys reads as keys of its own are put in braces.
             SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(tbxCommand.Text, "[+^%~(){}\[\]]", "{$0}") & "{ENTER}")
-            tbxEvents.AppendText(Chr(13) & Chr(10) & DateTime.Now.ToLongTimeString & " Command sent: " & tbxCommand.Text)
+            tbxEvents.AppendText(vbCrLf & DateTime.Now.ToLongTimeString & " Command sent: " & tbxCommand.Text)
         Catch ex As Exception
             MsgBox("Cannot send the command to the server: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
@@ -945,7 +945,7 @@ Partial Public Class Form1
 
         lvwSelectedMaps.Items.Clear()
         For Each line As String In File.ReadAllLines(path)
-            parts = line.Split(New Char() {" "c, Chr(9)}, StringSplitOptions.RemoveEmptyEntries)
+            parts = line.Split(New Char() {" "c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
             ' The size column must stay a whole number, so a line without one is skipped.
             If parts.Length < 4 OrElse parts(0).ToLower <> "maplist.append" OrElse Not Integer.TryParse(parts(3), size) Then
                 Continue For
@@ -1017,7 +1017,7 @@ Partial Public Class Form1
             ElseIf name.EndsWith("Port") Then
                 value = settings(i + 1).Text
             Else
-                value = Chr(34) & settings(i + 1).Text & Chr(34)
+                value = ControlChars.Quote & settings(i + 1).Text & ControlChars.Quote
             End If
             sw.WriteLine("sv." & name & " " & value)
         Next
@@ -1041,7 +1041,7 @@ Partial Public Class Form1
                 Continue For
             End If
             name = line.Substring(0, space)
-            value = line.Substring(space + 1).Trim().Trim(Chr(34))
+            value = line.Substring(space + 1).Trim().Trim(ControlChars.Quote)
 
             For i = 0 To settings.Length - 1 Step 2
                 If String.Compare(name, "sv." & settings(i), True) <> 0 Then
