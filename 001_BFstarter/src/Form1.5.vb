@@ -4,7 +4,7 @@ Imports Microsoft.Win32
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " 'status panel name constants "
+#Region " Status panel name constants "
     ' these really are constants (not read from resources)
     Private Const statusModName As String = "Current mod "
 #End Region
@@ -269,7 +269,7 @@ Partial Public Class Form1
     ''' Returns Nothing when no size button is checked. The caller's Try then swallows the failed
     ''' Tag read.
     ''' </summary>
-    Public Function GetSelectedMapSizeRadioButtion() As RadioButton
+    Public Function GetSelectedMapSizeRadioButton() As RadioButton
         If rbtnMapSize16.Checked Then Return rbtnMapSize16
         If rbtnMapSize32.Checked Then Return rbtnMapSize32
         If rbtnMapSize64.Checked Then Return rbtnMapSize64
@@ -360,7 +360,7 @@ Partial Public Class Form1
                 End If
 
                 Try
-                    Dim mapSize As Integer = CType(GetSelectedMapSizeRadioButtion.Tag, Integer)
+                    Dim mapSize As Integer = CType(GetSelectedMapSizeRadioButton.Tag, Integer)
 
                     Dim selectedMapItem As ListViewItem = lvwSelectedMaps.SelectedItems(0)
                     selectedMapItem.SubItems(1).Text = mapSize.ToString
@@ -751,7 +751,7 @@ Partial Public Class Form1
 
 #Region " Menu item and button events "
 
-    Private Sub MenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem4.Click
+    Private Sub MenuItemStart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem4.Click
         startServer()
     End Sub
 
