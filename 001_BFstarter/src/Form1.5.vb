@@ -467,15 +467,12 @@ Partial Public Class Form1
             End If
 
             ' get current gpm for this map
-            ' get list of all allowd sizes
 
 
             Dim selectedMap As Map = CType(lbxAvailMaps.SelectedItems(0), Map)
             Dim CurrGpm As String = selectedMap.GetGPM
-            Dim sizes As Integer
             Dim selgpm As String = CType(cmbxGamePlayModes.SelectedItem, String)
 
-            sizes = selectedMap.GetSizesForGPM(selgpm)
             If selgpm = CurrGpm Then
                 Exit Sub
             End If
@@ -484,8 +481,7 @@ Partial Public Class Form1
             SetAvailableMapSizes(240)
 
             'select new size button
-            Dim Size As Integer
-            Size = SetFirstAvailSizeButton()
+            SetFirstAvailSizeButton()
 
             selectedMap.SetGPM(cmbxGamePlayModes.Text)
         End If
