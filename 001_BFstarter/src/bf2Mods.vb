@@ -62,8 +62,7 @@ Public Class Map
     Sub New(ByVal di As DirectoryInfo, ByVal modd As bf2Mod)
         name = di.Name
         Try
-            Dim ds As New DataSet, et, r As DataRow, prr As DataRow, gp As String, s As Integer
-            Dim iFile As String = di.FullName + "\Info\" + di.Name + ".desc"
+            Dim ds As New DataSet, r As DataRow, prr As DataRow, gp As String, s As Integer
             ds.ReadXml(di.FullName + "\Info\" + di.Name + ".desc")
             ' Each row adds one mode and player count. When the loop ends, curgpm and cursize hold
             ' the values from the last row read.
@@ -90,8 +89,8 @@ Public Class Map
     ''' <summary>
     ''' Builds a placeholder map whose only flavor is "Read error" with size 0.
     ''' </summary>
-    Sub New(ByVal di As String)
-        name = di
+    Sub New(ByVal mapName As String)
+        name = mapName
         AddGpmNoRepeat("Read error")
         AddSize(0)
         AddFlavor("Read error", 0)
