@@ -28,7 +28,7 @@ Public Class NewMaterialForm
         SetCreateEnabled()
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbxMatID.TextChanged
+    Private Sub tbxMatID_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbxMatID.TextChanged
         SetCreateEnabled()
     End Sub
 
@@ -38,15 +38,15 @@ Public Class NewMaterialForm
     ''' every edit.
     ''' </summary>
     Sub SetCreateEnabled()
-        Dim e As Boolean = lbxMats.SelectedIndex <> -1
+        Dim canCreate As Boolean = lbxMats.SelectedIndex <> -1
         Try
             ' The result is discarded; only whether CInt throws matters.
             Dim testint As Integer = CInt(tbxMatID.Text)
         Catch ex As Exception
-            e = False
+            canCreate = False
         End Try
-        If tbxNewMatName.Text.Length < 2 Then e = False
-        btnCreate.Enabled = e
+        If tbxNewMatName.Text.Length < 2 Then canCreate = False
+        btnCreate.Enabled = canCreate
     End Sub
 
     ReadOnly Property NewMatID() As Integer
